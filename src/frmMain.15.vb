@@ -4,6 +4,9 @@ Partial Public Class frmMain
     ' When the user clicks next, for a random problem, start both timers. Otherwise, for each problem, state the next problem
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
 
+        ' Every new problem, random or from a table, starts with no wrong tries.
+        lblCount.Text = 0
+
         ' Progress through a times table is kept only in the text of lblNumTop and lblNumBottom.
         ' There is no counter variable. Each click reads the two labels, finds the one branch that
         ' matches the current pair and writes the next pair. frmMenu here is the Visual Basic

@@ -276,7 +276,7 @@ Partial Public Class frmMain
             picShow.Image = My.Resources.answer
             lblAnswer.Visible = True
             lblAnswer.Text = "0"
-            ' The count is reset only when the answer is revealed, so the next fact starts from
+            ' The count is reset here and again by btnNext_Click, so the next fact starts from
             ' zero attempts.
             lblCount.Text = 0
             btnNext.Visible = True

@@ -198,6 +198,7 @@ Public Class frmMenu
 
         ' Each frmMain field is reset on every start because the frmMain default instance keeps
         ' values from an earlier round when it is shown again.
+        frmMain.lblCount.Text = 0
         Dim rng As Random = New Random()
         Dim rng2 As Random = New Random()
 

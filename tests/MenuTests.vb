@@ -46,6 +46,7 @@ Public Class MenuTests
     Public Sub BackToMenu_YesShowsTheMenuForAnotherTable()
         Ui.Run(Sub()
                    Dim quiz = Ui.Begin(Function(menu) menu.radMult2)
+                   Ui.Answer(quiz, "5")
                    Ui.Later(Sub() Ui.Press(Ui.Modal(), "Yes"))
                    quiz.btnMenu.PerformClick()
 
@@ -56,6 +57,9 @@ Public Class MenuTests
                    again.btnGo.PerformClick()
                    Assert.True(quiz.Visible)
                    Assert.Equal("9 x 0", Ui.Problem(quiz))
+                   ' The new round starts with three tries, whatever the last one used.
+                   Ui.Answer(quiz, "5")
+                   Assert.Equal(Ui.Colour(My.Resources.incorrect), Ui.Colour(quiz.picShow.Image))
                End Sub)
     End Sub
 

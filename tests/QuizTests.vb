@@ -43,6 +43,11 @@ Public Class QuizTests
                    Assert.Equal("6 x 2", Ui.Problem(quiz))
                    Ui.Answer(quiz, "5")
                    Assert.Equal(Ui.Colour(My.Resources.incorrect), Ui.Colour(quiz.picShow.Image))
+                   ' A wrong try on a problem then answered right is not carried to the next one.
+                   Ui.Answer(quiz, "12")
+                   quiz.btnNext.PerformClick()
+                   Ui.Answer(quiz, "5")
+                   Assert.Equal(Ui.Colour(My.Resources.incorrect), Ui.Colour(quiz.picShow.Image))
                End Sub)
     End Sub
 
