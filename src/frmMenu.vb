@@ -200,7 +200,9 @@ Public Class frmMenu
         ' values from an earlier round when it is shown again.
         frmMain.lblCount.Text = 0
         Dim rng As Random = New Random()
-        Dim rng2 As Random = New Random()
+        ' rng2 is seeded from rng: two New Random made in the same clock tick share a seed on the
+        ' .NET Framework, and the top and bottom numbers would then be nearly equal.
+        Dim rng2 As Random = New Random(rng.Next())
 
         If radRandom.Checked Then
             frmMain.Show()
