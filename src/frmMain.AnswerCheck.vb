@@ -1,6 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Runs the routine named for the top factor's group and the bottom factor, chosen by the exact
     ''' text of lblNumTop and lblNumBottom. The table covers 12 top values (1 to 12) times 13 bottom

@@ -1,6 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
 
     ''' <summary>
     ''' Checks the box against 5 x 10 = 50. The match is on the exact text, so "50.0" passes

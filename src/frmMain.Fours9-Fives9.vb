@@ -1,6 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
 #Region " 4 x a "
     ''' <summary>
     ''' Checks the typed answer to 4 x 9 = 36. Text that is not a number is cleared and does not

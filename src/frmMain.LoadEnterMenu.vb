@@ -1,6 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Feedback and the next-question button start hidden, so nothing about an answer shows before
     ''' the user submits one.

@@ -1,6 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
     ' When the user clicks next, for a random problem, start both timers. Otherwise, for each problem, state the next problem
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
 

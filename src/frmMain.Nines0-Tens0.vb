@@ -1,6 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Checks txtAnswer against 9 × 0. Every NinesN method has this same shape and differs only in
     ''' the expected text and the flag it writes, so a change to the try rules has to be repeated in

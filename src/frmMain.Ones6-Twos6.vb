@@ -1,6 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Checks the typed answer for 1 × 6 and expects exactly the text "6". Each call is one try,
     ''' and lblCount holds the number of wrong tries so far on this question. Every method below

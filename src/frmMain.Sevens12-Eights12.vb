@@ -1,6 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
 #Region "Twelves"
 #End Region
 

@@ -1,6 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Checks the answer to 3 × 8 = 24 and stores the outcome in c9. Each call handles one try.
     ''' </summary>

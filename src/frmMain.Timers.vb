@@ -1,6 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
     ' Both timers tick in the same clock tick, and a plain New Random takes its seed from the clock
     ' on the .NET Framework, so each generator gets its own seed from this one.
     Private rndSeed As New Random

@@ -1,6 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
     'twelves
     ''' <summary>
     ''' Checks the typed answer to 12 × 3 = 36 and stores the result in c4. Each TwelvesN below

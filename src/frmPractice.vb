@@ -1,4 +1,3 @@
-Imports System.Windows
 ''' <summary>
 ''' Fixed 500x372 window; the table picture is drawn unscaled from the top-left.
 ''' </summary>
