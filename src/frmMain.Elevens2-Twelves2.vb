@@ -1,8 +1,4 @@
 Partial Public Class frmMain
-#Region "Variable"
-
-#End Region
-
     ''' <summary>
     ''' Checks txtAnswer against 11 x 2. Every question sub follows the same steps: ignore
     ''' non-numeric input, show a picture for right or wrong, reveal the answer on the third wrong

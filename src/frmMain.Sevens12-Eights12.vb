@@ -1,7 +1,4 @@
 Partial Public Class frmMain
-#Region "Twelves"
-#End Region
-
 #Region "Sevens 12"
     ''' <summary>
     ''' Checks the typed answer to 7 × 12 = 84 on each Enter. The learner gets three wrong numeric

@@ -1,6 +1,4 @@
 Partial Public Class frmMain
-    'counters
-
     ''' <summary>
     ''' Checks txtAnswer against 6 x 11 = 66. A numeric wrong entry counts as a try, and the third
     ''' one reveals the answer and ends the question the same way a right answer does.

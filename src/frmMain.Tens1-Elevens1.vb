@@ -1,8 +1,5 @@
 Partial Public Class frmMain
-#Region "Create Variable Array"
-#End Region
-
-#Region "Open Unknown Digital Tens Table"
+#Region "Tens"
     ''' <summary>
     ''' Checks the entry against 10 and records the result in c2. Each TensN method repeats these
     ''' steps with answer N x 10 and flag c(N+1); for example, Tens12 expects 120 and sets c13.
@@ -580,7 +577,7 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
-#Region "Open Unknown Digital Elevens Table"
+#Region "Elevens"
     ''' <summary>
     ''' Same steps as Tens1 with 0 as the answer, writing c1. Only the text "0" matches, so entries
     ''' such as "00" or "-0" pass the numeric check but count as wrong tries.
@@ -676,10 +673,6 @@ Partial Public Class frmMain
             c2 = 0
         End If
     End Sub
-
-#End Region
-#Region "Variables"
-
 
 #End Region
 End Class

@@ -13,7 +13,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.multiplication.frmMenu
+            Me.MainForm = Global.Multiplication.frmMenu
         End Sub
     End Class
 End Namespace
