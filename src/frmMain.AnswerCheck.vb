@@ -6,7 +6,7 @@ Partial Public Class frmMain
     ''' block matches and the method returns without calling anything or signalling it. Examples are
     ''' a top of "0", an empty label, "01" or " 5".
     ''' </summary>
-    Private Sub Awswer()
+    Private Sub Answer()
 
         ' Each pair is tested by its own If rather than an ElseIf chain, so all 156 tests are
         ' evaluated on every call, even after a match. The pairs are distinct, so with unchanged

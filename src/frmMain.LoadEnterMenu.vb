@@ -10,8 +10,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnEnter_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnEnter.Click
-        ' Enter does nothing itself beyond calling Awswer.
-        Awswer()
+        ' Enter does nothing itself beyond calling Answer.
+        Answer()
     End Sub
 
     'Goes back to the main menu

@@ -36,7 +36,7 @@ Partial Class frmMenu
         Me.radMult12 = New System.Windows.Forms.RadioButton
         Me.btnGo = New System.Windows.Forms.Button
         Me.radRandom = New System.Windows.Forms.RadioButton
-        Me.btnPractive = New System.Windows.Forms.Button
+        Me.btnPractice = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'radMult1
@@ -224,21 +224,21 @@ Partial Class frmMenu
         Me.radRandom.Text = "Random"
         Me.radRandom.UseVisualStyleBackColor = True
         '
-        'btnPractive
+        'btnPractice
         '
-        Me.btnPractive.BackColor = System.Drawing.Color.Transparent
-        Me.btnPractive.BackgroundImage = My.Resources.Resources.multButton1
-        Me.btnPractive.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
-        Me.btnPractive.FlatAppearance.BorderSize = 0
-        Me.btnPractive.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Transparent
-        Me.btnPractive.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
-        Me.btnPractive.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btnPractive.Location = New System.Drawing.Point(481, 331)
-        Me.btnPractive.Name = "btnPractive"
-        Me.btnPractive.Size = New System.Drawing.Size(75, 30)
-        Me.btnPractive.TabIndex = 14
-        Me.btnPractive.Text = "Practice"
-        Me.btnPractive.UseVisualStyleBackColor = False
+        Me.btnPractice.BackColor = System.Drawing.Color.Transparent
+        Me.btnPractice.BackgroundImage = My.Resources.Resources.multButton1
+        Me.btnPractice.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.btnPractice.FlatAppearance.BorderSize = 0
+        Me.btnPractice.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Transparent
+        Me.btnPractice.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Transparent
+        Me.btnPractice.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnPractice.Location = New System.Drawing.Point(481, 331)
+        Me.btnPractice.Name = "btnPractice"
+        Me.btnPractice.Size = New System.Drawing.Size(75, 30)
+        Me.btnPractice.TabIndex = 14
+        Me.btnPractice.Text = "Practice"
+        Me.btnPractice.UseVisualStyleBackColor = False
         '
         'frmMenu
         '
@@ -248,7 +248,7 @@ Partial Class frmMenu
         Me.BackgroundImage = My.Resources.Resources.multMenu
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(598, 423)
-        Me.Controls.Add(Me.btnPractive)
+        Me.Controls.Add(Me.btnPractice)
         Me.Controls.Add(Me.radRandom)
         Me.Controls.Add(Me.btnGo)
         Me.Controls.Add(Me.radMult12)
@@ -287,5 +287,5 @@ Partial Class frmMenu
     Friend WithEvents radMult12 As System.Windows.Forms.RadioButton
     Friend WithEvents btnGo As System.Windows.Forms.Button
     Friend WithEvents radRandom As System.Windows.Forms.RadioButton
-    Friend WithEvents btnPractive As System.Windows.Forms.Button
+    Friend WithEvents btnPractice As System.Windows.Forms.Button
 End Class

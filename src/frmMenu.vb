@@ -224,7 +224,7 @@ Public Class frmMenu
 
     End Sub
 
-    Private Sub btnPractive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPractive.Click
+    Private Sub btnPractice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPractice.Click
         ' ShowDialog is modal, so the menu stays blocked until the practice window closes.
         frmPractice.ShowDialog()
     End Sub

@@ -32,7 +32,7 @@ Public Class MenuTests
                                 table = Ui.Modal()
                                 table.Close()
                             End Sub)
-                   menu.btnPractive.PerformClick()
+                   menu.btnPractice.PerformClick()
 
                    Assert.Same(My.Forms.frmPractice, table)
                    Assert.Equal("Multiplication Table", table.Text)
